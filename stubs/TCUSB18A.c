@@ -19,10 +19,10 @@
 
 static struct {
     int opened;
-    uint8_t outputs, outputs_set;
+    uint8_t outputs;
     uint32_t inputs;
     uint8_t counters[8];
-    double ana_out[2], ana_out_set[2], ana_in[4];
+    double ana_out[2], ana_in[4];
 } module;
 
 static int check(int badr)
@@ -59,9 +59,8 @@ int TCUSB18A_Refresh(int badr)
     int err = check(badr);
     if (err != 0)
         return err;
-    module.outputs = module.outputs_set & 0x0F;
-    memcpy(module.ana_out, module.ana_out_set, sizeof module.ana_out);
-    uint32_t inputs = module.outputs | (uint32_t)module.outputs << 4;
+    uint32_t outputs = module.outputs & 0x0F;
+    uint32_t inputs = outputs | outputs << 4;
     for (int n = 0; n < 8; n++)
         if ((inputs & ~module.inputs) & (1u << n))
             module.counters[n]++;
@@ -75,7 +74,7 @@ int TCUSB18A_Output(int badr, uint8_t outputs)
 {
     int err = check(badr);
     if (err == 0)
-        module.outputs_set = outputs;
+        module.outputs = outputs;
     return err;
 }
 
@@ -116,7 +115,7 @@ int TCUSB18A_AnaOutVolts(int badr, int n, double volts)
         return err;
     if (n < 1 || n > 2)
         return 5;
-    module.ana_out_set[n - 1] = volts;
+    module.ana_out[n - 1] = volts;
     return 0;
 }
 
