@@ -79,8 +79,14 @@ Public Partial Class FrmDemoTCSUB18A
         Dim BADR As Integer = 1
         Dim firmwareversion As Byte = 0
         Dim dllversion As Byte = 0
-        ' CUInt throws if the text is not a whole number within the UInt32 range.
-        serialn = CUInt(Txt_serie.Text)
+        ' CUInt throws if the text is no number within the UInt32 range; that is reported as a
+        ' wrong serial number and the form stays open for another try.
+        Try
+            serialn = CUInt(Txt_serie.Text)
+        Catch
+            MessageBox.Show("Numero de serie incorrect")
+            Exit Sub
+        End Try
         err18A = TCUSB18A.TCUSB18A_OpenN(BADR, serialn)
         If err18A = 0 Then
             ModuleOpened = True

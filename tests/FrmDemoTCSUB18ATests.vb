@@ -65,9 +65,10 @@ Public Class FrmDemoTCSUB18ATests
     End Sub
 
     <Theory>
-    <InlineData("1234", "99", "Numero de serie incorrect")>
-    <InlineData(Nothing, "1234", "Pas de module TC/USB-18A détecté")>
-    Public Sub OpenThatFailsShowsWhyAndClosesTheWindow(ByVal plugged As String, ByVal typed As String, ByVal expected As String)
+    <InlineData("1234", "99", "Numero de serie incorrect", True)>
+    <InlineData(Nothing, "1234", "Pas de module TC/USB-18A détecté", True)>
+    <InlineData("1234", "", "Numero de serie incorrect", False)>
+    Public Sub OpenThatFailsShowsWhy(ByVal plugged As String, ByVal typed As String, ByVal expected As String, ByVal closesTheWindow As Boolean)
         Environment.SetEnvironmentVariable("TCUSB18A_SERIAL", plugged)
         Dim shown As String = Nothing
         Dim dismiss As New Timer With {.Interval = 200}
@@ -86,7 +87,7 @@ Public Class FrmDemoTCSUB18ATests
         OpenForm(typed)
         dismiss.Dispose()
         Assert.Equal(expected, shown)
-        Assert.True(form.IsDisposed)
+        Assert.Equal(closesTheWindow, form.IsDisposed)
     End Sub
 
     <Fact>
