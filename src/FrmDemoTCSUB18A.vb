@@ -22,7 +22,7 @@ Public Partial Class FrmDemoTCSUB18A
         InitializeComponent()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub FrmDemoTCSUB18A_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -129,37 +129,37 @@ Public Partial Class FrmDemoTCSUB18A
 
     Private Sub timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer1.Tick
         Dim inputs As UInt32 = &H0
-        Dim temp As Double = 0.0
+        Dim volts As Double = 0.0
         Const BADR As Integer = 1
-        Dim values As Byte = 0
+        Dim count As Byte = 0
 
         TCUSB18A.TCUSB18A_Refresh(1)
         TCUSB18A.TCUSB18A_Input(1, inputs)
-        ' values is a Byte reused for each counter, so a count shows as 0 to 255.
-        TCUSB18A.TCUSB18A_Counter(BADR, 1, values)
-        Txt_E1.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 2, values)
-        Txt_E2.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 3, values)
-        Txt_E3.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 4, values)
-        Txt_E4.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 5, values)
-        Txt_E5.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 6, values)
-        Txt_E6.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 7, values)
-        Txt_E7.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_Counter(BADR, 8, values)
-        Txt_E8.Text = Convert.ToString(values)
-        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 1, temp)
-        LabelTxt_Ana1.Text = temp.ToString("0.00")
-        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 2, temp)
-        LabelTxt_Ana2.Text = temp.ToString("0.00")
-        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 3, temp)
-        LabelTxt_Ana3.Text = temp.ToString("0.00")
-        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 4, temp)
-        LabelTxt_Ana4.Text = temp.ToString("0.00")
+        ' count is a Byte reused for each counter, so a count shows as 0 to 255.
+        TCUSB18A.TCUSB18A_Counter(BADR, 1, count)
+        Txt_E1.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 2, count)
+        Txt_E2.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 3, count)
+        Txt_E3.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 4, count)
+        Txt_E4.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 5, count)
+        Txt_E5.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 6, count)
+        Txt_E6.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 7, count)
+        Txt_E7.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_Counter(BADR, 8, count)
+        Txt_E8.Text = Convert.ToString(count)
+        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 1, volts)
+        LabelTxt_Ana1.Text = volts.ToString("0.00")
+        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 2, volts)
+        LabelTxt_Ana2.Text = volts.ToString("0.00")
+        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 3, volts)
+        LabelTxt_Ana3.Text = volts.ToString("0.00")
+        TCUSB18A.TCUSB18A_AnaInVolts(BADR, 4, volts)
+        LabelTxt_Ana4.Text = volts.ToString("0.00")
         ' Bit n-1 of inputs is input En, e.g. inputs = 5 lights E1 and E3.
         If (inputs And 1) > 0 Then
             Btn_E1.BackColor = Color.Lime
