@@ -92,7 +92,7 @@ Public Partial Class FrmDemoTCSUB18A
             ModuleOpened = True
             ' Pads to eight digits, e.g. 1234 shows as "SN: 00001234".
             LabelSN.Text = "SN: " + serialn.ToString("00000000")
-            TCUSB18A.TCUSB18A_Refresh(1)
+            TCUSB18A.TCUSB18A_Refresh(BADR)
             err18A = TCUSB18A.TCUSB18A_Version(BADR, firmwareversion, dllversion)
             LabelVersion.Text = "Version DLL: " + dllversion.ToString() + " Version Firmware: " + firmwareversion.ToString()
             ' Polling starts only after a successful open, so the timer never reads before OpenN
@@ -133,8 +133,8 @@ Public Partial Class FrmDemoTCSUB18A
         Const BADR As Integer = 1
         Dim count As Byte = 0
 
-        TCUSB18A.TCUSB18A_Refresh(1)
-        TCUSB18A.TCUSB18A_Input(1, inputs)
+        TCUSB18A.TCUSB18A_Refresh(BADR)
+        TCUSB18A.TCUSB18A_Input(BADR, inputs)
         ' count is a Byte reused for each counter, so a count shows as 0 to 255.
         TCUSB18A.TCUSB18A_Counter(BADR, 1, count)
         Txt_E1.Text = Convert.ToString(count)
