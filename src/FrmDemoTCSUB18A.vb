@@ -27,9 +27,8 @@ Public Partial Class FrmDemoTCSUB18A
     End Sub
 
     Private Sub Btn_S1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S1.Click
-        ' Flips only S1's bit, e.g. 5 (S1 and S3 on) Xor 1 gives 4. Xor yields an Integer, so
-        ' ToByte narrows it back; the value stays within 0 to 15.
-        D_output = Convert.ToByte(D_output Xor 1)
+        ' Flips only S1's bit, e.g. 5 (S1 and S3 on) Xor 1 gives 4; the value stays within 0 to 15.
+        D_output = D_output Xor 1
         err18A = TCUSB18A.TCUSB18A_Output(1, D_output)
         TCUSB18A.TCUSB18A_Refresh(1)
         ' Lime marks an output as on. The button starts with its default colour, so the first
@@ -42,7 +41,7 @@ Public Partial Class FrmDemoTCSUB18A
     End Sub
 
     Private Sub Btn_S2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S2.Click
-        D_output = Convert.ToByte(D_output Xor 2)
+        D_output = D_output Xor 2
         err18A = TCUSB18A.TCUSB18A_Output(1, D_output)
         TCUSB18A.TCUSB18A_Refresh(1)
         If Btn_S2.BackColor = Color.Lime Then
@@ -53,7 +52,7 @@ Public Partial Class FrmDemoTCSUB18A
     End Sub
 
     Private Sub Btn_S3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S3.Click
-        D_output = Convert.ToByte(D_output Xor 4)
+        D_output = D_output Xor 4
         err18A = TCUSB18A.TCUSB18A_Output(1, D_output)
         TCUSB18A.TCUSB18A_Refresh(1)
         If Btn_S3.BackColor = Color.Lime Then
@@ -64,7 +63,7 @@ Public Partial Class FrmDemoTCSUB18A
     End Sub
 
     Private Sub Btn_S4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_S4.Click
-        D_output = Convert.ToByte(D_output Xor 8)
+        D_output = D_output Xor 8
         err18A = TCUSB18A.TCUSB18A_Output(1, D_output)
         TCUSB18A.TCUSB18A_Refresh(1)
         If Btn_S4.BackColor = Color.Lime Then
@@ -204,18 +203,14 @@ Public Partial Class FrmDemoTCSUB18A
     End Sub
 
     Private Sub Btn_Ana1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Ana1.ValueChanged
-        Dim value_voltsInt As Double = 0.0
         ' The designer limits this value to -10 to 10 in steps of 0.1. Each step raises
         ' ValueChanged and sends a new voltage.
-        value_voltsInt = Convert.ToDouble(Btn_Ana1.Value)
-        TCUSB18A.TCUSB18A_AnaOutVolts(1, 1, value_voltsInt)
+        TCUSB18A.TCUSB18A_AnaOutVolts(1, 1, Btn_Ana1.Value)
         TCUSB18A.TCUSB18A_Refresh(1)
     End Sub
 
     Private Sub Btn_Ana2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Ana2.ValueChanged
-        Dim value_voltsInt As Double = 0.0
-        value_voltsInt = Convert.ToDouble(Btn_Ana2.Value)
-        TCUSB18A.TCUSB18A_AnaOutVolts(1, 2, value_voltsInt)
+        TCUSB18A.TCUSB18A_AnaOutVolts(1, 2, Btn_Ana2.Value)
         TCUSB18A.TCUSB18A_Refresh(1)
     End Sub
 
